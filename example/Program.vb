@@ -1,0 +1,8 @@
+Module Program
+    Sub Main()
+        Console.WriteLine("Lookup of 'Greeting': " & If(Global.My.Resources.ResourceManager.GetString("Greeting"), "(none)"))
+        Settings.Save()
+        Settings.Reload()
+        Console.WriteLine("Settings saved and reloaded: " & Settings.IsSynchronized.ToString())
+    End Sub
+End Module
