@@ -3,6 +3,6 @@ Module Program
         Console.WriteLine("Lookup of 'Greeting': " & If(Global.My.Resources.ResourceManager.GetString("Greeting"), "(none)"))
         Settings.Save()
         Settings.Reload()
-        Console.WriteLine("Settings saved and reloaded: " & Settings.IsSynchronized.ToString())
+        Console.WriteLine("Settings saved and reloaded; synchronized: " & Settings.IsSynchronized.ToString())
     End Sub
 End Module
